@@ -1,6 +1,5 @@
 ' Stand-in for the form framework's list population settings and its business-object base class,
 ' which fills a DataTable by running SQL on the database of the "Database" connection string.
-Imports System.Configuration
 Imports MySqlConnector
 
 Namespace Global.MicroFour.StrataFrame.UI

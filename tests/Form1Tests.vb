@@ -1,4 +1,3 @@
-Imports System.Configuration
 Imports MySqlConnector
 Imports WindowsApplication2
 Imports Xunit
